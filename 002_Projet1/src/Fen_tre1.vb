@@ -17,10 +17,10 @@ If Résultat = "OK" Then
 ' Cleared only after a file is chosen; cancelling keeps the current list.
 listBox1.Items.Clear()
 Nom_Complet_du_Fichier = openFileDialog1.FileName
-Résultat = VelerSoftware_AccessPlugin.Connect_Access("" & Nom_Complet_du_Fichier & "", "")
+Résultat = CyvoLio_AccessPlugin.Connect_Access("" & Nom_Complet_du_Fichier & "", "")
 ' Only a result of 1 counts as connected.
 If Résultat = 1 Then
-Liste_des_Tables = VelerSoftware_AccessPlugin.GetTableList_Access()
+Liste_des_Tables = CyvoLio_AccessPlugin.GetTableList_Access()
 X = 0
 While X < Liste_des_Tables.Count
 listBox1.Items.Add("" & Liste_des_Tables.Item(X) & "")
@@ -36,11 +36,11 @@ Element_Selectionné = listBox1.Text
 ' Empty text means no selection; grid and save button stay unchanged.
 If Element_Selectionné <> "" Then
 button2.Enabled = True
-dataGridView1.DataSource = VelerSoftware_AccessPlugin.GetDataTable_Access("" & Element_Selectionné & "")
+dataGridView1.DataSource = CyvoLio_AccessPlugin.GetDataTable_Access("" & Element_Selectionné & "")
 End If
 End Sub
 Public Sub button2_Click(sender As Object, e As EventArgs)
 ' Saves to the table last double-clicked; button2 stays disabled until one is.
-VelerSoftware_AccessPlugin.UpdateDataTable_Access(CType(dataGridView1.DataSource, DataTable), "" & Element_Selectionné & "")
+CyvoLio_AccessPlugin.UpdateDataTable_Access(CType(dataGridView1.DataSource, DataTable), "" & Element_Selectionné & "")
 End Sub
 End Class
