@@ -77,8 +77,8 @@ Public Class AppTests
     <Fact>
     Sub AddItemListView_fills_the_item()
         Dim Item = CyvoLio_GeneralPlugin.AddItemListView("Name", "Text", "Tooltip", 2, True)
-        Assert.Equal({"Name", "Text", "Tooltip", "2"}, {Item.Name, Item.Text, Item.ToolTipText, Item.ImageKey})
-        Assert.Equal(2, Item.StateImageIndex)
+        Assert.Equal({"Name", "Text", "Tooltip"}, {Item.Name, Item.Text, Item.ToolTipText})
+        Assert.Equal({2, 2}, {Item.ImageIndex, Item.StateImageIndex})
         Assert.True(Item.Checked)
     End Sub
 End Class

@@ -48,6 +48,9 @@ Public Class Projet1Tests
         Fenêtre.listBox1_DoubleClick(Nothing, Nothing)
         Assert.True(Fenêtre.button2.Enabled)
         Assert.Equal(2, CType(Fenêtre.dataGridView1.DataSource, DataTable).Rows.Count)
+        Ouvrir(MakeDatabase(), True)
+        Assert.False(Fenêtre.button2.Enabled)
+        Assert.Null(Fenêtre.dataGridView1.DataSource)
     End Sub
 
     <Fact>

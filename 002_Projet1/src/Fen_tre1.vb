@@ -14,8 +14,10 @@ Public Sub button1_Click(sender As Object, e As EventArgs)
 ' Keeps the DialogResult name as text, so the check compares it with "OK".
 Résultat = openFileDialog1.ShowDialog().ToString()
 If Résultat = "OK" Then
-' Cleared only after a file is chosen; cancelling keeps the current list.
+' Cleared only after a file is chosen; cancelling keeps the current list, grid and save button.
 listBox1.Items.Clear()
+button2.Enabled = False
+dataGridView1.DataSource = Nothing
 Nom_Complet_du_Fichier = openFileDialog1.FileName
 Résultat = CyvoLio_AccessPlugin.Connect_Access("" & Nom_Complet_du_Fichier & "", "")
 ' Only a result of 1 counts as connected.
@@ -40,7 +42,7 @@ dataGridView1.DataSource = CyvoLio_AccessPlugin.GetDataTable_Access("" & Element
 End If
 End Sub
 Public Sub button2_Click(sender As Object, e As EventArgs)
-' Saves to the table last double-clicked; button2 stays disabled until one is.
+' Saves to the table last double-clicked; button2 stays disabled until one is in the open database.
 CyvoLio_AccessPlugin.UpdateDataTable_Access(CType(dataGridView1.DataSource, DataTable), "" & Element_Selectionné & "")
 End Sub
 End Class

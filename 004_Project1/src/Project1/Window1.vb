@@ -18,8 +18,10 @@ Partial Public Class Window1
         ' The dialog result becomes its enum name, so only "OK" goes on.
         Result = openFileDialog1.ShowDialog.ToString
         If Result = "OK" Then
-            ' Cleared first, so a failed connection leaves the list empty.
+            ' Cleared first, so a failed connection leaves the list and grid empty and saving disabled.
             listBox1.Items.Clear()
+            button2.Enabled = False
+            dataGridView1.DataSource = Nothing
             Full_File_Name = openFileDialog1.FileName
             Result = CyvoLio_AccessPlugin.Connect_Access("" & Full_File_Name & "", "")
             ' Only a connect result equal to 1 counts as success.
@@ -39,7 +41,7 @@ Partial Public Class Window1
     Sub listBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Selected_Item = listBox1.Text
         If Selected_Item <> "" Then
-            ' Saving stays disabled until a table has been loaded.
+            ' Saving stays disabled until a table of the open database has been loaded.
             button2.Enabled = True
             dataGridView1.DataSource = CyvoLio_AccessPlugin.GetDataTable_Access("" & Selected_Item & "")
         End If

@@ -20,8 +20,11 @@ Public Class CyvoLio_GeneralPlugin
         'File creation and serialization
         Dim stream As System.IO.Stream = System.IO.File.Create(FileName)
         Dim serializer As New System.Runtime.Serialization.Formatters.Binary.BinaryFormatter()
-        serializer.Serialize(stream, ObjectToSerialize)
-        stream.Close()
+        Try
+            serializer.Serialize(stream, ObjectToSerialize)
+        Finally
+            stream.Close()
+        End Try
     End Function
 
     Public Shared Function Deserialize(ByVal FileName As String) As Object
@@ -47,7 +50,7 @@ Public Class CyvoLio_GeneralPlugin
             .Name = Nom
             .Text = Texte
             .ToolTipText = InfoBulle
-            .ImageKey = Img
+            .ImageIndex = Img
             .StateImageIndex = Img
             .Checked = Coche
         End With
