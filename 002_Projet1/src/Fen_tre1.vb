@@ -8,7 +8,7 @@ Public Shared Sub Main()
 _manager.Run(Environment.GetCommandLineArgs())
 End Sub
 Public Sub Form_Load(sender As Object, e As EventArgs)
-openFileDialog1.InitialDirectory = "" & Application.StartupPath & ""
+openFileDialog1.InitialDirectory = Application.StartupPath
 End Sub
 Public Sub button1_Click(sender As Object, e As EventArgs)
 ' Keeps the DialogResult name as text, so the check compares it with "OK".
@@ -19,13 +19,13 @@ listBox1.Items.Clear()
 button2.Enabled = False
 dataGridView1.DataSource = Nothing
 Nom_Complet_du_Fichier = openFileDialog1.FileName
-Résultat = CyvoLio_AccessPlugin.Connect_Access("" & Nom_Complet_du_Fichier & "", "")
+Résultat = CyvoLio_AccessPlugin.Connect_Access(Nom_Complet_du_Fichier, "")
 ' Only a result of 1 counts as connected.
 If Résultat = 1 Then
 Liste_des_Tables = CyvoLio_AccessPlugin.GetTableList_Access()
 X = 0
 While X < Liste_des_Tables.Count
-listBox1.Items.Add("" & Liste_des_Tables.Item(X) & "")
+listBox1.Items.Add(Liste_des_Tables.Item(X))
 X = X + 1
 End While
 Else
@@ -38,11 +38,11 @@ Element_Selectionné = listBox1.Text
 ' Empty text means no selection; grid and save button stay unchanged.
 If Element_Selectionné <> "" Then
 button2.Enabled = True
-dataGridView1.DataSource = CyvoLio_AccessPlugin.GetDataTable_Access("" & Element_Selectionné & "")
+dataGridView1.DataSource = CyvoLio_AccessPlugin.GetDataTable_Access(Element_Selectionné)
 End If
 End Sub
 Public Sub button2_Click(sender As Object, e As EventArgs)
 ' Saves to the table last double-clicked; button2 stays disabled until one is in the open database.
-CyvoLio_AccessPlugin.UpdateDataTable_Access(CType(dataGridView1.DataSource, DataTable), "" & Element_Selectionné & "")
+CyvoLio_AccessPlugin.UpdateDataTable_Access(CType(dataGridView1.DataSource, DataTable), Element_Selectionné)
 End Sub
 End Class

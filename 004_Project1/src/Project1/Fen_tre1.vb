@@ -28,10 +28,10 @@ Public Class Fenêtre1
         CType(New_WebBrowser, System.Windows.Forms.WebBrowser).Dock = DockStyle.Fill
 
         ' Ajout d'un TabPage
-        tabControl1.TabPages.Add("Tab" & X & "", "Tab" & X & "")
+        tabControl1.TabPages.Add("Tab" & X, "Tab" & X)
 
         ' Ajout du WebBrowser dans un TabPage
-        tabControl1.TabPages.Item("Tab" & X & "").Controls.Add(New_WebBrowser)
+        tabControl1.TabPages.Item("Tab" & X).Controls.Add(New_WebBrowser)
 
         Tabs_Count = tabControl1.TabPages.Count
         ' The newest page is always last, at Count - 1.

@@ -11,7 +11,7 @@ Partial Public Class Window1
     End Sub
 
     Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        openFileDialog1.InitialDirectory = "" & System.Windows.Forms.Application.StartupPath & ""
+        openFileDialog1.InitialDirectory = System.Windows.Forms.Application.StartupPath
     End Sub
 
     Sub button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -23,13 +23,13 @@ Partial Public Class Window1
             button2.Enabled = False
             dataGridView1.DataSource = Nothing
             Full_File_Name = openFileDialog1.FileName
-            Result = CyvoLio_AccessPlugin.Connect_Access("" & Full_File_Name & "", "")
+            Result = CyvoLio_AccessPlugin.Connect_Access(Full_File_Name, "")
             ' Only a connect result equal to 1 counts as success.
             If Result = 1 Then
                 Tables_List = CyvoLio_AccessPlugin.GetTableList_Access()
                 X = 0
                 Do While X < Tables_List.Count
-                    listBox1.Items.Add("" & Tables_List(X) & "")
+                    listBox1.Items.Add(Tables_List(X))
                     X = X + 1
                 Loop
             Else
@@ -43,13 +43,13 @@ Partial Public Class Window1
         If Selected_Item <> "" Then
             ' Saving stays disabled until a table of the open database has been loaded.
             button2.Enabled = True
-            dataGridView1.DataSource = CyvoLio_AccessPlugin.GetDataTable_Access("" & Selected_Item & "")
+            dataGridView1.DataSource = CyvoLio_AccessPlugin.GetDataTable_Access(Selected_Item)
         End If
     End Sub
 
     Sub button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Writes to the table last double-clicked, not the one now highlighted.
-        CyvoLio_AccessPlugin.UpdateDataTable_Access(dataGridView1.DataSource, "" & Selected_Item & "")
+        CyvoLio_AccessPlugin.UpdateDataTable_Access(dataGridView1.DataSource, Selected_Item)
     End Sub
 
 End Class
