@@ -6,7 +6,6 @@ Public Class Classe1
         ' Concatenation turns Nothing into empty text; ToString gives "Abort", "Retry" or
         ' "Ignore".
         Résultat = MessageBox.Show("" & Message, "" & Titre, MessageBoxButtons.AbortRetryIgnore, MessageBoxIcon.None).ToString
-        ' Chr(34) wraps the button name in double quotes.
-        Return ("Vous avez cliqué sur le bouton " & Chr(34) & Résultat & Chr(34))
+        Return "Vous avez cliqué sur le bouton " & ControlChars.Quote & Résultat & ControlChars.Quote
     End Function
 End Class
