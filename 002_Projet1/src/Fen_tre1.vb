@@ -43,6 +43,6 @@ End If
 End Sub
 Public Sub button2_Click(sender As Object, e As EventArgs)
 ' Saves to the table last double-clicked; button2 stays disabled until one is in the open database.
-CyvoLio_AccessPlugin.UpdateDataTable_Access(CType(dataGridView1.DataSource, DataTable), Element_Selectionné)
+CyvoLio_AccessPlugin.UpdateDataTable_Access(dataGridView1.DataSource, Element_Selectionné)
 End Sub
 End Class

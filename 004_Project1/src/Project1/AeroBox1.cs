@@ -28,8 +28,8 @@ namespace Project1
             this.ResumeLayout(false);
 
             this.Load += Form_Load;
-            this.OnOKButtonClicked += new VelerSoftware.WizardLib.AeroWindowsForm.OnOKButtonClickedEventHandler(AeroBox1_OnOKButtonClicked);
-            this.OnCancelButtonClicked += new VelerSoftware.WizardLib.AeroWindowsForm.OnCancelButtonClickedEventHandler(AeroBox1_OnCancelButtonClicked);
+            this.OnOKButtonClicked += AeroBox1_OnOKButtonClicked;
+            this.OnCancelButtonClicked += AeroBox1_OnCancelButtonClicked;
 
         }
 

@@ -25,7 +25,7 @@ Public Class Fenêtre1
 
         New_WebBrowser = New System.Windows.Forms.WebBrowser
         New_WebBrowser.Navigate("http://www.homepage.example")
-        CType(New_WebBrowser, System.Windows.Forms.WebBrowser).Dock = DockStyle.Fill
+        New_WebBrowser.Dock = DockStyle.Fill
 
         ' Ajout d'un TabPage
         tabControl1.TabPages.Add("Tab" & X, "Tab" & X)

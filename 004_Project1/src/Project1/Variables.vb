@@ -7,7 +7,7 @@ Public Result As Object = New Object
 Public Selected_Item As Object = New Object
 Public Tables_List As New List(Of Object)
 Public X As Object = New Object
-Public New_WebBrowser As Object = New Object
+Public New_WebBrowser As WebBrowser
 Public Tabs_Count As Object = New Object
 Private _Window1 As New Window1
     Public Property Window1() As Window1
